@@ -334,6 +334,7 @@ Public Class Form_main
         CheckBox_restart.Checked = adminlist.getRight(selID, eRights.restart)
         CheckBox_timelimit.Checked = adminlist.getRight(selID, eRights.fraglimit)
         CheckBox_unbanip.Checked = adminlist.getRight(selID, eRights.removeban)
+        CheckBox_max.Checked = (adminlist.getRightsByID(selID) And eRights.max) = eRights.max
     End Sub
 
 
