@@ -22,12 +22,13 @@ Public Class Form_main
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' Yes opens the save dialog and then loads anyway, even if that dialog is cancelled. No
-        ' discards the changes. Cancel stops the load.
+        ' Yes opens the save dialog and stops the load if nothing was saved. No discards the
+        ' changes. Cancel stops the load.
         If (Me.changesMade) Then
             Dim msgResult As DialogResult = MsgBox("Changes were made, save before closing ?", MsgBoxStyle.YesNoCancel, appText)
             If (msgResult = DialogResult.Yes) Then
                 chooseSaveFile()
+                If Me.changesMade Then Exit Sub
             End If
             If (msgResult = DialogResult.Cancel) Then
                 Exit Sub
@@ -203,6 +204,8 @@ Public Class Form_main
             Dim msgResult As DialogResult = MsgBox("Changes were made, save before closing ?", MsgBoxStyle.YesNoCancel, appText)
             If (msgResult = DialogResult.Yes) Then
                 chooseSaveFile()
+                ' Keeps the window open when nothing was saved.
+                If Me.changesMade Then e.Cancel = True
             End If
             If (msgResult = DialogResult.Cancel) Then
                 ' Keeps the window open.
@@ -332,7 +335,7 @@ Public Class Form_main
         CheckBox_proctected.Checked = adminlist.getRight(selID, eRights.protectname)
         CheckBox_rcon.Checked = adminlist.getRight(selID, eRights.rcon)
         CheckBox_restart.Checked = adminlist.getRight(selID, eRights.restart)
-        CheckBox_timelimit.Checked = adminlist.getRight(selID, eRights.fraglimit)
+        CheckBox_timelimit.Checked = adminlist.getRight(selID, eRights.timelimit)
         CheckBox_unbanip.Checked = adminlist.getRight(selID, eRights.removeban)
         CheckBox_max.Checked = (adminlist.getRightsByID(selID) And eRights.max) = eRights.max
     End Sub
@@ -378,6 +381,7 @@ Public Class Form_main
             End If
 
             objCurrenUserReg.SetValue("rootpath", Me.rootpath)
+            objCurrenUserReg.Close()
 
             save_registry = True
         Catch ex As Exception
@@ -396,6 +400,7 @@ Public Class Form_main
                 If Not myValue Is Nothing Then
                     Me.rootpath = CStr(myValue)
                 End If
+                objCurrenUserReg.Close()
             End If
 
             load_registry = True
@@ -433,7 +438,7 @@ Public Class Form_main
     End Sub
 
     Private Sub CheckBox_timelimit_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_timelimit.CheckedChanged
-        If Not checkboxLock Then adminlist.setRight(selID, eRights.fraglimit, CheckBox_timelimit.Checked)
+        If Not checkboxLock Then adminlist.setRight(selID, eRights.timelimit, CheckBox_timelimit.Checked)
         If selID > 0 And Not checkboxLock Then changesMade = True
     End Sub
 
@@ -474,11 +479,18 @@ Public Class Form_main
 
     ''' <summary>
     ''' The enable and disable part runs even while locked. Filling or clearing CheckBox_max
-    ''' therefore also sets whether the other boxes can be used. Their checked values are kept.
+    ''' therefore also sets whether the other boxes can be used. Their checked values are kept,
+    ''' except when the user unticks it and so clears every right.
     ''' </summary>
     Private Sub CheckBox_max_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_max.CheckedChanged
         If Not checkboxLock Then adminlist.setRight(selID, eRights.max, CheckBox_max.Checked)
         If selID > 0 And Not checkboxLock Then changesMade = True
+        ' The boxes are loaded again so they show the cleared rights.
+        If Not checkboxLock And Not CheckBox_max.Checked Then
+            checkboxLock = True
+            fillRightsField()
+            checkboxLock = False
+        End If
 
 
         If CheckBox_max.Checked Then

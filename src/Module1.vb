@@ -7,7 +7,7 @@ Public Enum eRights
     restart = 4
     gametype = 8
     fraglimit = 16
-    timelimit = 16
+    timelimit = 8192
     kick = 32
     badcmd = 64
     ban = 128
@@ -74,7 +74,7 @@ Module Module1
         Else
             x = fname.LastIndexOf(DPS)
             ' "C:\a\b.ini" gives "C:\a", without the trailing separator.
-            s = fname.Substring(0, x)
+            s = fname.Substring(0, Math.Max(x, 0))
         End If
 
         Return s

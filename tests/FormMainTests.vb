@@ -57,23 +57,30 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub Select_ShowsTheBitsAndTheBoxesWriteThem()
-        Load("login=amy  password=a1  rights=5", "login=max  password=m1  rights=16383")
+        Load("login=amy  password=a1  rights=21", "login=max  password=m1  rights=16383")
         main.ListView2.Items(0).Selected = True
         Dim id As Integer = adminlist.id(0)
         Assert.Equal("amy", main.Label_adminname.Text)
         Assert.True(main.CheckBox_proctected.Checked And main.CheckBox_restart.Checked And Not main.CheckBox_maps.Checked)
+        Assert.True(main.CheckBox_fraglimit.Checked And Not main.CheckBox_timelimit.Checked)
 
         main.CheckBox_kick.Checked = True
         main.CheckBox_proctected.Checked = False
-        Assert.Equal(4 Or 32, adminlist.getRightsByID(id))
+        main.CheckBox_timelimit.Checked = True
+        main.CheckBox_fraglimit.Checked = False
+        Assert.Equal(4 Or 32 Or 8192, adminlist.getRightsByID(id))
         main.CheckBox_max.Checked = True
         Assert.Equal(16383, adminlist.getRightsByID(id))
         Assert.False(main.CheckBox_kick.Enabled)
+        main.CheckBox_max.Checked = False
+        Assert.Equal(0, adminlist.getRightsByID(id))
+        Assert.False(main.CheckBox_kick.Checked Or Not main.CheckBox_kick.Enabled)
+        main.CheckBox_max.Checked = True
         main.Button4.PerformClick()
         Assert.Equal(0, adminlist.getRightsByID(id))
         Assert.True(main.CheckBox_kick.Enabled)
         main.Button3.PerformClick()
-        Assert.Equal(8191 - 1024, adminlist.getRightsByID(id))
+        Assert.Equal(16383 - 1024, adminlist.getRightsByID(id))
 
         main.ListView2.Items(1).Selected = True
         Assert.True(main.CheckBox_max.Checked And Not main.CheckBox_kick.Enabled)
@@ -120,11 +127,17 @@ Public Class FormMainTests
         Load("login=amy  password=a1  rights=5")
         main.ListView2.Items(0).Selected = True
         main.CheckBox_kick.Checked = True
-        Using answers As New Dialogs(Dialogs.Press("Cancel"), Dialogs.Press("No"))
+        ' Yes with the save dialog cancelled keeps the window and stops a load.
+        Using answers As New Dialogs(Dialogs.Press("Cancel"), Dialogs.Press("Yes"), Dialogs.Press("Cancel"),
+                                     Dialogs.Press("Yes"), Dialogs.Press("Cancel"), Dialogs.Press("No"))
             main.Close()
             Assert.True(main.Visible)
             main.Close()
-            Assert.Equal(Enumerable.Repeat("Changes were made, save before closing ?", 2), answers.Messages)
+            Assert.True(main.Visible)
+            main.Button1.PerformClick()
+            Assert.Equal({"amy a1"}, Names(main))
+            main.Close()
+            Assert.Equal(Enumerable.Repeat("Changes were made, save before closing ?", 4), answers.Messages)
         End Using
         Assert.True(main.IsDisposed)
 
