@@ -168,7 +168,7 @@ Public Class cl_List
         ' No slot has id 0, so all four arrays grow by 10 and the first new slot is used; for
         ' example, arr_border 0 becomes 10 and index 0 is returned. Because of this, the function
         ' never returns -1.
-        If getFreeIndex < 0 Then 'Array vergr..ern
+        If getFreeIndex < 0 Then 'Array vergrößern
             arr_border += 10
             ReDim Preserve id(arr_border)
             ReDim Preserve name(arr_border)
