@@ -12,7 +12,10 @@ Public Class Form_ae_admin
         Me.Text = "add admin"
         TextBox_name.Text = ""
         TextBox_password.Text = ""
-        Return Me.ShowDialog() = Windows.Forms.DialogResult.OK
+        Add = Me.ShowDialog() = Windows.Forms.DialogResult.OK
+        ' Disposed once closed, so no finalizer lays it out at the program's end; the default
+        ' instance is made again on the next use.
+        Me.Dispose()
     End Function
 
     Public Function Edit(ByVal id As Integer) As Boolean
@@ -21,7 +24,8 @@ Public Class Form_ae_admin
         Me.Text = "edit admin"
         TextBox_name.Text = adminlist.getAdminByID(id)
         TextBox_password.Text = adminlist.getPasswordByID(id)
-        Return Me.ShowDialog() = Windows.Forms.DialogResult.OK
+        Edit = Me.ShowDialog() = Windows.Forms.DialogResult.OK
+        Me.Dispose()
     End Function
 
     Private Sub Button_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ok.Click
